@@ -164,7 +164,6 @@ Partial Class Form2
         '
         Me.ClimaBindingSource.DataMember = "Clima"
         Me.ClimaBindingSource.DataSource = Me.NawDataDataSet
-        Me.ClimaBindingSource.Sort = "Clima"
         '
         'NawDataDataSet
         '
@@ -903,6 +902,7 @@ Partial Class Form2
         CType(Me.NawDataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MesiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OreBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ClimaBindingSource.Sort = "Clima"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
