@@ -225,7 +225,7 @@ Public Class Form2
         End If
 
         Warmup = ""
-        Practice1 = GeneraWeather("Practice2", Test_Tendenza, OraPract, TempPract, R_Variability, Moltiplicatore, 0, Warmup, AmbientTemp, TempAttenua, Recclima, Recmese)
+        Practice1 = GeneraWeather("Practice1", Test_Tendenza, OraPract, TempPract, R_Variability, Moltiplicatore, 0, Warmup, AmbientTemp, TempAttenua, Recclima, Recmese)
         Practice1 = " Practice1" & vbLf & Practice1 & " }" & vbLf
 
         ' With A = 100 / Moltiplicatore and a multiplier of 1, r = 50 gives 50 / (101 - 50) =
@@ -659,7 +659,7 @@ Exit_Warmup_WeatherFile_Generation:
 
 
     Private Sub TB_result_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_result.SelectionChanged
-        MsgBox("It's not possible to copy data in view mode")
+        If TB_result.SelectionLength > 0 Then MsgBox("It's not possible to copy data in view mode")
     End Sub
 
     ''' <summary>
@@ -868,7 +868,7 @@ end_line_RaceStart_not_found:
     End Function
 
     Private Sub RTB_Test_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RTB_Test.SelectionChanged
-        MsgBox("It's not possible to copy data in view mode.")
+        If RTB_Test.SelectionLength > 0 Then MsgBox("It's not possible to copy data in view mode.")
     End Sub
 
     Private Sub PB_Importante_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_Importante.Click
