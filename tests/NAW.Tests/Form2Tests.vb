@@ -216,7 +216,7 @@ Public Class Form2Tests
     Public Sub Polling_RewritesTheFileWhenItChanges_AndLogsIt()
         Start()
         Dim polling = Global.N.A.W.My.MyProject.Forms.WPolling
-        Dim hidden As Boolean, quiet, edited, log As String
+        Dim hidden As Boolean, quiet = "", edited = "", log = ""
 
         Dim texts = Click(Form.PB_POLLING,
             Sub(window)
