@@ -11,9 +11,10 @@ Namespace NawDataDataSetTableAdapters
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             Dim Data As New NawDataDataSet
             Data.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NawData.xml"))
+            Dim Source As DataTable = Data.Tables(dataTable.TableName)
             If ClearBeforeFill Then dataTable.Clear()
-            dataTable.Merge(Data.Tables(dataTable.TableName))
-            Return Data.Tables(dataTable.TableName).Rows.Count
+            dataTable.Merge(Source)
+            Return Source.Rows.Count
         End Function
     End Class
 
