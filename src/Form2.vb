@@ -81,11 +81,11 @@ Public Class Form2
         OraQualify2 = CB_OraQualify2.Text
         OraWarmUp = CB_OraWarmUp.Text
         Dim Moltiplicatore As Double
-        Moltiplicatore = TB_moltiplicatore.Text
 
         Try
             ' Assigning text to a Double converts it. Non-numeric text throws and is reported by
             ' the Catch below.
+            Moltiplicatore = TB_moltiplicatore.Text
             TempGara = TB_DurataGara.Text
             TempTestDay = TB_DurataTestDay.Text
             TempPract = TB_DurataPractice1.Text
@@ -162,10 +162,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -213,10 +213,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -251,10 +251,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -287,10 +287,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -321,10 +321,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -357,10 +357,10 @@ Public Class Form2
         If R_Clima < Variabilita3 Then
             R_Variability = 3
         Else
-            If R_Mese < (Variabilita3 + Variabilita5) Then
+            If R_Clima < (Variabilita3 + Variabilita5) Then
                 R_Variability = 5
             Else
-                If R_Mese < (Variabilita3 + Variabilita5 + Variabilita7) Then
+                If R_Clima < (Variabilita3 + Variabilita5 + Variabilita7) Then
                     R_Variability = 7
                 Else
                     R_Variability = 10
@@ -553,8 +553,8 @@ Loop_Warmup_WeatherFile_Generation:
         If Ore >= 25 Then Ore = Ore - 24 'Passaggio alle 24
 
         ' Adding 3/60 twenty times does not give exactly 1 in binary floating point, so the hour
-        ' change is detected with a small tolerance.
-        If Ore >= Ore_Iniziali + 0.9999 Then 'passaggio tra un ora e l'altra!! 
+        ' change is detected with a small tolerance. Ore below Ore_Iniziali has just wrapped past 24.
+        If Ore >= Ore_Iniziali + 0.9999 Or Ore < Ore_Iniziali Then 'passaggio tra un ora e l'altra!! 
             Ore_Iniziali = Ore_Iniziali + 1
             If Ore_Iniziali = 25 Then
                 Ore_Iniziali = 1

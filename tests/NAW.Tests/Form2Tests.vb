@@ -92,8 +92,31 @@ Public Class Form2Tests
         Assert.NotEqual(before, Form.TB_UtimaModifica.Text)
     End Sub
 
+    <Fact>
+    Public Sub Calculate_TakesTheVariabilityFromTheClimateDraw()
+        Start()
+        ' The month factor lifts the test day's climate draw above 1000, past every threshold of
+        ' the weather/track, so its variability is 10; the tendency draw, below 101, would give 5.
+        Dim climate = Form.NawDataDataSet.Clima.FindByClima(Form.CB_Clima.Text)
+        climate("Variabilità 3") = 0 : climate("Variabilità 5") = 101 : climate("Variabilità 7") = 0
+        Form.NawDataDataSet.Mesi.FindByMese(Form.CB_Mese.Text)("Moltiplicatore % Aumento Variabilità") = 1000
+        ' With a cap of 1 the conditions move at most 0.06 * variability a step: 0.3 at 5, 0.6 at 10.
+        For Each tendency As DataRow In Form.NawDataDataSet.Tendenze
+            tendency("Condizioni Coefficiente Variabilità Min") = 1 : tendency("Condizioni Coefficiente Variabilità Max") = 1
+        Next
+        Form.TB_DurataTestDay.Text = "2000"
+
+        Click(Form.PB_Calcola)
+
+        Dim written = File.ReadAllText(Weather)
+        Dim conditions = Regex.Matches(written.Substring(0, written.IndexOf(" Practice1")), "Minute=(\d+)\n  \{\n   Conditions=([\d.]+)").Cast(Of Match)() _
+            .Where(Function(entry) CInt(entry.Groups(1).Value) Mod 3 = 0).Select(Function(entry) Double.Parse(entry.Groups(2).Value, CultureInfo.InvariantCulture)).ToList()
+        Assert.Contains(conditions.Skip(1).Zip(conditions, Function(after, before) Math.Abs(after - before)), Function(change) change > 0.31)
+    End Sub
+
     <Theory>
     <InlineData("TB_DurataGara", "abc", "Use only numeric digits for times and durations")>
+    <InlineData("TB_moltiplicatore", "abc", "Use only numeric digits for times and durations")>
     <InlineData("TB_DurataPractice1", "2001", "Use sensible values for durations and times")>
     <InlineData("CB_Clima", "- Gen - Arctic", "Select a valid weather/track")>
     <InlineData("CB_Mese", "Smarch", "Select a valid month")>
