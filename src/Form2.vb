@@ -666,7 +666,7 @@ Exit_Warmup_WeatherFile_Generation:
     ''' This handles Click rather than CheckedChanged, so the changes FileCheck makes to Checked do
     ''' not rewrite the file's attributes. By the time Click is raised, Checked has already toggled.
     ''' </summary>
-    Private Sub CB_Readonly_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Readonly.Click
+    Private Sub CB_Readonly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Readonly.Click
 
         Dim s As String
         s = sender.ToString
@@ -814,7 +814,7 @@ end_line_RaceStart_not_found:
     ''' Toggles the view panels. RTB_Test.Visible doubles as the flag Calcola uses to skip writing,
     ''' and FileCheck runs again because the Polling button depends on it.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PM_ChangeMode.Click
+    Private Sub PM_ChangeMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PM_ChangeMode.Click
         If RTB_Test.Visible Then
             RTB_Test.Visible = False
             TB_result.Visible = False
@@ -974,7 +974,7 @@ end_line_SessionRaceMins_not_found:
     ''' ShowDialog blocks here until the polling window closes. Meanwhile the main form stays
     ''' hidden, and the tray icon can bring the polling window back.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_POLLING.Click
+    Private Sub PB_POLLING_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_POLLING.Click
         WPolling.Timer.Start()
         WPolling.RTB_Polling.Text = "Every time the file will be modified NAW will generate a new WEATHER.TXT" & vbLf & vbLf & "Polling started..."
         Me.ShowInTaskbar = False
