@@ -451,8 +451,8 @@ Public Class Form2
         ' example, 2 and 6 with a draw of 0.5 give 4.
         VarCondMax = VariCondMin + ((VarCondMax - VariCondMin) * Rnd())
 
-        Dim AmbientTemp_Attuale, AmbientTemp_Attua_raw, Attua_raw, AmbientTemp_a_Ora, Deltat_ore, deltat_min As Double
-        Dim WarmupA As Double
+        Dim AmbientTemp_Attuale, TrackTemp_Attuale, Attua_raw, AmbientTemp_a_Ora, ElapsedMin, deltat_min As Double
+        Dim DeltaTemp As Double
         If AmbientTemp = -1000 Then
             AmbientTemp = TempMin + (Rnd() * (TempMax - TempMin))
         Else
@@ -472,9 +472,9 @@ Public Class Form2
         OreRecset = NawDataDataSet.Ore.FindByOre(CDbl(Ora))
 
         Dim SesOra As Integer
-        Dim Ore, VarTemp, Min, WetnessNextOra As Double
-        Dim Condizioni, Wetness, OffPathWetness_attua, VarWetness, Factor As Double
-        Dim TrackTemp_Warmup As Object
+        Dim Ore, VarTemp, Min, VarTempNextOra As Double
+        Dim Condizioni, Wetness, OffPathWetness_attua, TempDrift, Factor As Double
+        Dim SessionString As Object
 
         SesOra = CInt(Ora)
         VarTemp = OreRecset("Modificatore Temperature").ToString
@@ -486,7 +486,7 @@ Public Class Form2
 
         Dim OreRecsetNext As DataRow
         NextSesOra = Ore
-        ' Hours run 1..24, so the hour after 24 is 1. WetnessNextOra holds the next hour's
+        ' Hours run 1..24, so the hour after 24 is 1. VarTempNextOra holds the next hour's
         ' temperature modifier and is used to interpolate within the hour.
         If Ore = 24 Then
             SesOraNext = SesOra - 23
@@ -494,7 +494,7 @@ Public Class Form2
             SesOraNext = SesOra + 1
         End If
         OreRecsetNext = NawDataDataSet.Ore.FindByOre(SesOraNext)
-        WetnessNextOra = OreRecsetNext("Modificatore temperature").ToString
+        VarTempNextOra = OreRecsetNext("Modificatore temperature").ToString
 
         Condizioni = System.Math.Min(99, CondMin + (Rnd() * (CondMax - CondMin)))
 
@@ -504,7 +504,7 @@ Public Class Form2
         ' Track temperature is ambient plus the hour table's difference, minus a tenth of the
         ' conditions, plus up to 3 at random. A difference of 10 with conditions 30 adds between 7
         ' and 10.
-        AmbientTemp_Attua_raw = AmbientTemp_Attuale + ((OreRecset("Differenza massima tra temperatura ambiente e  Track iniziale").ToString - (Condizioni / 10)) + (Rnd() * 3))
+        TrackTemp_Attuale = AmbientTemp_Attuale + ((OreRecset("Differenza massima tra temperatura ambiente e  Track iniziale").ToString - (Condizioni / 10)) + (Rnd() * 3))
 
         ' IIf evaluates every argument, so all the Rnd calls run whatever the band. The bands are:
         ' below 50 dry; up to 75 gives 0..20; up to 85 gives 20..60; above that 25..100.
@@ -520,35 +520,35 @@ Public Class Form2
                 Replace(System.Math.Round(Wetness, 2), ",", ".", 1) & vbLf & "  OffPathWetness=" & _
                 Replace(System.Math.Round(OffPathWetness_attua, 2), ",", ".", 1) & vbLf & "  AmbientTemp=" & _
                 Replace(System.Math.Round(AmbientTemp_Attuale, 2), ",", ".", 1) & vbLf & "  TrackTemp=" & _
-                Replace(System.Math.Round(AmbientTemp_Attua_raw, 2), ",", ".", 1) & vbLf
+                Replace(System.Math.Round(TrackTemp_Attuale, 2), ",", ".", 1) & vbLf
 
-        TrackTemp_Warmup = " {" & vbLf & "  Conditions=" & _
+        SessionString = " {" & vbLf & "  Conditions=" & _
         Replace(Math.Round(Condizioni, 2), ",", ".", 1) & vbLf & "  OnPathWetness=" & _
         Replace(System.Math.Round(Wetness, 2), ",", ".", 1) & vbLf & "  OffPathWetness=" & _
         Replace(System.Math.Round(OffPathWetness_attua, 2), ",", ".", 1) & vbLf & "  AmbientTemp=" & _
         Replace(System.Math.Round(AmbientTemp_Attuale, 2), ",", ".", 1) & vbLf & "  TrackTemp=" & _
-        Replace(System.Math.Round(AmbientTemp_Attua_raw, 2), ",", ".", 1) & vbLf
-        RTB_Test.Text = RTB_Test.Text & SessionName & vbLf & TrackTemp_Warmup
+        Replace(System.Math.Round(TrackTemp_Attuale, 2), ",", ".", 1) & vbLf
+        RTB_Test.Text = RTB_Test.Text & SessionName & vbLf & SessionString
 
 
-        Deltat_ore = 0
+        ElapsedMin = 0
         ' The loop adds 3 minutes at a time and stops once past Durata. A 30-minute session gets
         ' entries at 3, 6, ... 30, ten in all.
         deltat_min = 3
         Attua_raw = (Rnd() * VarCondMax * 2) - VarCondMax
-        VarWetness = (Rnd() * VariTemp * 2) - VariTemp
+        TempDrift = (Rnd() * VariTemp * 2) - VariTemp
         Dim Ore_Iniziali As Double
         Ore_Iniziali = Ore
         Dim CountWUPMin As Long
         CountWUPMin = 0
-        Dim TrackTemp_Attua As Object
+        Dim MinuteString As Object
 
 Loop_Warmup_WeatherFile_Generation:
-        Deltat_ore = Deltat_ore + deltat_min
+        ElapsedMin = ElapsedMin + deltat_min
         ' Minutes elapsed within the current hour; 75 gives 15. This matches the clock because
         ' sessions start on whole hours.
-        Min = (((Deltat_ore / 60) - Fix((Deltat_ore / 60))) * 60)
-        If Deltat_ore > Durata Then GoTo Exit_Warmup_WeatherFile_Generation
+        Min = (((ElapsedMin / 60) - Fix((ElapsedMin / 60))) * 60)
+        If ElapsedMin > Durata Then GoTo Exit_Warmup_WeatherFile_Generation
         Ore = Ore + (deltat_min / 60)
         If Ore >= 25 Then Ore = Ore - 24 'Passaggio alle 24
 
@@ -571,14 +571,14 @@ Loop_Warmup_WeatherFile_Generation:
                 SesOraNext = SesOra + 1
             End If
             OreRecsetNext = NawDataDataSet.Ore.FindByOre(SesOraNext)
-            WetnessNextOra = OreRecsetNext("Modificatore temperature").ToString
+            VarTempNextOra = OreRecsetNext("Modificatore temperature").ToString
         End If
 
-        ' VarWetness is a random walk bounded to ±VariTemp. Each step is up to ±(VariTemp / 10) *
+        ' TempDrift is a random walk bounded to ±VariTemp. Each step is up to ±(VariTemp / 10) *
         ' (Variability / 5) per minute, so VariTemp 10 and Variability 5 allow ±3 per 3-minute
         ' step.
-        VarWetness = VarWetness + ((Rnd() * ((VariTemp / 10) * (Variability / 5)) * 2) - ((VariTemp / 10) * (Variability / 5))) * deltat_min
-        VarWetness = System.Math.Min(VariTemp, System.Math.Max(-VariTemp, VarWetness))
+        TempDrift = TempDrift + ((Rnd() * ((VariTemp / 10) * (Variability / 5)) * 2) - ((VariTemp / 10) * (Variability / 5))) * deltat_min
+        TempDrift = System.Math.Min(VariTemp, System.Math.Max(-VariTemp, TempDrift))
 
         Attua_raw = Attua_raw + ((Rnd() * (VarCondMax * 2)) - VarCondMax)
         ' After clamping to ±VarCondMax, the change is scaled by 3 / 50 * Variability, which is
@@ -599,31 +599,31 @@ Loop_Warmup_WeatherFile_Generation:
         End If
         ' Linear interpolation between this hour's modifier and the next hour's. Values 2 and 4 at
         ' minute 30 give 3, which is then scaled by the clear fraction.
-        AmbientTemp_a_Ora = VarTemp + ((WetnessNextOra - VarTemp) * (Min / 60))
+        AmbientTemp_a_Ora = VarTemp + ((VarTempNextOra - VarTemp) * (Min / 60))
         AmbientTemp_a_Ora = AmbientTemp_a_Ora * ((100 - Condizioni) / 100)
-        ' A rise in conditions lowers the temperature and VarWetness raises it. The multiplier
+        ' A rise in conditions lowers the temperature and TempDrift raises it. The multiplier
         ' factor 1 + 2 * (M - 1) is 1 at M = 1 and 5 at M = 3.
-        WarmupA = ((-(Attua_raw / 10) + (VarWetness / 15)) / 5) * deltat_min * (1 + ((Moltiplicatore - 1) * 2))
-        AmbientTemp = AmbientTemp + WarmupA
+        DeltaTemp = ((-(Attua_raw / 10) + (TempDrift / 15)) / 5) * deltat_min * (1 + ((Moltiplicatore - 1) * 2))
+        AmbientTemp = AmbientTemp + DeltaTemp
         AmbientTemp = System.Math.Min(TempMax, System.Math.Max(TempMin, AmbientTemp))
 
         ' When this step is expected to carry conditions across 70, an extra entry one minute
         ' earlier pins them at 69.9 (or 70.1 when falling). The crossing then happens within that
         ' last minute.
         If Condizioni < 70 And System.Math.Min(99, System.Math.Max(0, Condizioni + Attua_raw)) > 70 Then
-            TrackTemp_Attua = "  Minute=" & Math.Round((Deltat_ore - 1), 2) & vbLf _
+            MinuteString = "  Minute=" & Math.Round((ElapsedMin - 1), 2) & vbLf _
                 & "  {" & vbLf & "   Conditions=69.9" & vbLf _
                 & "   AmbientTemp=" & _
                 Replace(Math.Round(AmbientTemp + AmbientTemp_a_Ora, 2), ",", ".", 1) & vbLf & "  }" & vbLf
 
         Else
             If Condizioni > 70 And System.Math.Min(99, System.Math.Max(0, Condizioni + Attua_raw)) < 70 Then
-                TrackTemp_Attua = "  Minute=" & Math.Round((Deltat_ore - 1), 2) & vbLf _
+                MinuteString = "  Minute=" & Math.Round((ElapsedMin - 1), 2) & vbLf _
                     & "  {" & vbLf & "   Conditions=70.1" & vbLf _
                     & "   AmbientTemp=" & _
                     Replace(Math.Round(AmbientTemp + AmbientTemp_a_Ora, 2), ",", ".", 1) & vbLf & "  }" & vbLf
             Else
-                TrackTemp_Attua = ""
+                MinuteString = ""
             End If
 
         End If
@@ -632,19 +632,19 @@ Loop_Warmup_WeatherFile_Generation:
         Condizioni = System.Math.Min(99, System.Math.Max(0, Condizioni + Attua_raw * (1 + (0.5 * (Moltiplicatore - 1)))))
         ' The written AmbientTemp includes the hourly offset, but the stored AmbientTemp does not,
         ' so the offset never builds up across steps.
-        TrackTemp_Attua = TrackTemp_Attua & "  Minute=" & Math.Round(Deltat_ore, 2) & vbLf & "  {" & vbLf & _
+        MinuteString = MinuteString & "  Minute=" & Math.Round(ElapsedMin, 2) & vbLf & "  {" & vbLf & _
         "   Conditions=" & Replace(Math.Round(Condizioni, 2), ",", ".", 1) & vbLf & _
         "   AmbientTemp=" & Replace(Math.Round(AmbientTemp + AmbientTemp_a_Ora, 2), ",", ".", 1) & vbLf & "  }" & vbLf
 
-        If Deltat_ore <= duratawarmup Then
-            WarmupString = WarmupString & TrackTemp_Attua
+        If ElapsedMin <= duratawarmup Then
+            WarmupString = WarmupString & MinuteString
         End If
 
-        TrackTemp_Warmup = TrackTemp_Warmup & TrackTemp_Attua
+        SessionString = SessionString & MinuteString
         GoTo Loop_Warmup_WeatherFile_Generation
 Exit_Warmup_WeatherFile_Generation:
 
-        Return TrackTemp_Warmup
+        Return SessionString
     End Function
 
     ''' <summary>
