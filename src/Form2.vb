@@ -49,7 +49,6 @@ Public Class Form2
     ''' anything is written.
     ''' </summary>
     Sub Calcola(ByVal Verbose As String)
-        Dim lv_cont_file_modificati As Long
         ' Randomize seeds from the system timer, so each run produces a different file.
         Randomize()
         Dim TempGara, TempTestDay, TempPract, TempPract2, TempQualify, TempQualify2, TempWarmup As Double
@@ -394,7 +393,6 @@ Public Class Form2
                     MsgBox("Weather.txt file is in use. N.A.W. NOT applied.", MsgBoxStyle.Critical, "Error")
                 Else
                     WPolling.RTB_Polling.AppendText(vbLf & vbLf & Format(Now(), "dddd, d MMM yyyy ore HH:mm:ss") & vbLf & ex.Message)
-                    lv_cont_file_modificati = lv_cont_file_modificati + 1
                 End If
                 Exit Sub
             End Try
@@ -469,7 +467,7 @@ Public Class Form2
         AmbientTemp = System.Math.Min(TempMax, System.Math.Max(TempMin, AmbientTemp))
 
         Dim OreRecset As DataRow
-        OreRecset = NawDataDataSet.Ore.FindByOre(CDbl(Ora))
+        OreRecset = NawDataDataSet.Ore.FindByOre(Ora)
 
         Dim SesOra As Integer
         Dim Ore, VarTemp, Min, VarTempNextOra As Double
@@ -481,11 +479,9 @@ Public Class Form2
 
         Ore = Ora
 
-        Dim NextSesOra As Double
         Dim SesOraNext As Integer
 
         Dim OreRecsetNext As DataRow
-        NextSesOra = Ore
         ' Hours run 1..24, so the hour after 24 is 1. VarTempNextOra holds the next hour's
         ' temperature modifier and is used to interpolate within the hour.
         If Ore = 24 Then
@@ -539,8 +535,6 @@ Public Class Form2
         TempDrift = (Rnd() * VariTemp * 2) - VariTemp
         Dim Ore_Iniziali As Double
         Ore_Iniziali = Ore
-        Dim CountWUPMin As Long
-        CountWUPMin = 0
         Dim MinuteString As Object
 
 Loop_Warmup_WeatherFile_Generation:
@@ -668,8 +662,6 @@ Exit_Warmup_WeatherFile_Generation:
     ''' </summary>
     Private Sub CB_Readonly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Readonly.Click
 
-        Dim s As String
-        s = sender.ToString
         If CB_Readonly.Checked Then
             System.IO.File.SetAttributes(TB_FileName.Text, System.IO.File.GetAttributes(TB_FileName.Text) Or FileAttributes.ReadOnly)
         Else
@@ -679,9 +671,7 @@ Exit_Warmup_WeatherFile_Generation:
     End Sub
 
     Private Sub TB_FileName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_FileName.Leave
-        Dim s As String
-        s = TB_FileName.Text()
-        FileCheck(s, True)
+        FileCheck(TB_FileName.Text, True)
     End Sub
 
     Private Sub PB_README_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_README.Click
